@@ -225,43 +225,6 @@ Partial Public Class passwords_shared_default_aspx
     End Sub
     
     '''<summary>
-    '''__BuildControl__control326 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated method.
-    '''</remarks>
-    <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function __BuildControl__control326() As Telerik.Web.UI.GridTemplateColumn
-        Dim __ctrl As Telerik.Web.UI.GridTemplateColumn
-        
-        __ctrl = New Telerik.Web.UI.GridTemplateColumn()
-        
-        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control327), Nothing)
-        __ctrl.UniqueName = "PasswordColumn"
-        __ctrl.DataField = "Password"
-        __ctrl.SortExpression = "Password"
-        __ctrl.HeaderText = "Password"
-        __ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.EqualTo
-        __ctrl.AutoPostBackOnFilter = true
-        Return __ctrl
-    End Function
-    
-    '''<summary>
-    '''__BuildControl__control327 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated method.
-    '''</remarks>
-    <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Sub __BuildControl__control327(ByVal __ctrl as System.Web.UI.Control)
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
-        
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControl__control328
-        __parser.AddParsedSubObject(__ctrl1)
-        
-    End Sub
-    
-    '''<summary>
     '''__BuildControl__control328 control.
     '''</summary>
     '''<remarks>

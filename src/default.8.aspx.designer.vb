@@ -123,8 +123,8 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBinding__control290(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As WebControls.Image = CType(sender, WebControls.Image)
         Dim container As GridItem = CType(target.BindingContainer, GridItem)
-        target.ImageUrl = Convert.ToString(IIf(Not HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "PL_ImageFileName").ToString()) = "", "~/images/lookupimages/" & HttpUtility.HtmlEncode(Me.Eval("PL_ImageFileName").ToString()), "~/images/bullet_key.png"), Globalization.CultureInfo.CurrentCulture)
-        target.ToolTip = Convert.ToString("Tree Path = " & ReturnFullTreePath(HttpUtility.HtmlEncode(Me.Eval("TreePath")), HttpUtility.HtmlEncode(Me.Eval("PasswordList"))), Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = Convert.ToString(IIf(Not HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "PL_ImageFileName").ToString()) = "", "~/images/lookupimages/" & HttpUtility.HtmlEncode(Me.Eval("PL_ImageFileName").ToString()), "~/images/bullet_key.png"), System.Globalization.CultureInfo.CurrentCulture)
+        target.ToolTip = Convert.ToString("Tree Path = " & ReturnFullTreePath(HttpUtility.HtmlEncode(Me.Eval("TreePath")), HttpUtility.HtmlEncode(Me.Eval("PasswordList"))), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <DebuggerNonUserCode()> _
@@ -137,7 +137,7 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBind__control292(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim container As GridItem = CType(target.BindingContainer, GridItem)
-        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("Title")), Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("Title")), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     <DebuggerNonUserCode()> _
@@ -158,7 +158,7 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBinding__control291(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As LinkButton = CType(sender, LinkButton)
         Dim container As GridItem = CType(target.BindingContainer, GridItem)
-        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}", Me.Eval("PasswordID"), Me.Eval("PasswordListID"), HttpUtility.HtmlEncode(Me.Eval("PasswordList")), Me.Eval("Permissions")), Globalization.CultureInfo.CurrentCulture)
+        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}", Me.Eval("PasswordID"), Me.Eval("PasswordListID"), HttpUtility.HtmlEncode(Me.Eval("PasswordList")), Me.Eval("Permissions")), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <DebuggerNonUserCode()> _
@@ -178,7 +178,7 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBinding__control293(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As WebControls.Image = CType(sender, WebControls.Image)
         Dim container As GridItem = CType(target.BindingContainer, GridItem)
-        target.ImageUrl = Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "Notes").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "Notes").ToString()) = "", "~/images/spacer.gif", "~/images/black-alert-16.png"), Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "Notes").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "Notes").ToString()) = "", "~/images/spacer.gif", "~/images/black-alert-16.png"), System.Globalization.CultureInfo.CurrentCulture)
         target.Visible = CBool(IIf((HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "Notes").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "Notes").ToString()) = "") Or Me.Session("Notes_Visible") = "False", "false", "true"))
     End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBinding__control295(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As WebControls.Image = CType(sender, WebControls.Image)
         Dim container As GridItem = CType(target.BindingContainer, GridItem)
-        target.ImageUrl = Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "FavoritePasswordID").ToString() = "", "~/images/spacer.gif", "~/images/black-favorite-16.png"), Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "FavoritePasswordID").ToString() = "", "~/images/spacer.gif", "~/images/black-favorite-16.png"), System.Globalization.CultureInfo.CurrentCulture)
         target.Visible = CBool(IIf(DataBinder.Eval(container.DataItem, "FavoritePasswordID").ToString() = "", "false", "true"))
     End Sub
 
@@ -238,8 +238,8 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBinding__control296(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As ImageButton = CType(sender, ImageButton)
         Dim container As GridItem = CType(target.BindingContainer, GridItem)
-        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}", Me.Eval("PasswordID"), Me.Eval("PasswordListID"), Me.Eval("Title"), Me.Eval("PasswordList"), Me.Eval("LinkID"), Me.Eval("Permissions")), Globalization.CultureInfo.CurrentCulture)
-        target.ImageUrl = Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "DocumentID").ToString() = "", "~/images/spacer.gif", "~/images/black-copy-16.png"), Globalization.CultureInfo.CurrentCulture)
+        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}", Me.Eval("PasswordID"), Me.Eval("PasswordListID"), Me.Eval("Title"), Me.Eval("PasswordList"), Me.Eval("LinkID"), Me.Eval("Permissions")), System.Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "DocumentID").ToString() = "", "~/images/spacer.gif", "~/images/black-copy-16.png"), System.Globalization.CultureInfo.CurrentCulture)
         target.Visible = CBool(IIf(DataBinder.Eval(container.DataItem, "DocumentID").ToString() = "", "false", "true"))
     End Sub
 
@@ -262,9 +262,9 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBinding__control297(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As ImageButton = CType(sender, ImageButton)
         Dim container As GridItem = CType(target.BindingContainer, GridItem)
-        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}", Me.Eval("PasswordID"), Me.Eval("PasswordListID"), Me.Eval("Title"), Me.Eval("PasswordList"), Me.Eval("LinkID"), Me.Eval("Permissions")), Globalization.CultureInfo.CurrentCulture)
-        target.ImageUrl = Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "LinkID").ToString() = "", "~/images/spacer.gif", "~/images/black-link-16.png"), Globalization.CultureInfo.CurrentCulture)
-        CType(target, IAttributeAccessor).SetAttribute("hiddenValues", Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}", Me.Eval("PasswordID"), HttpUtility.HtmlEncode(Me.Eval("Title")), Me.Eval("PasswordListID"), Me.Eval("LinkID")), Globalization.CultureInfo.CurrentCulture))
+        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}", Me.Eval("PasswordID"), Me.Eval("PasswordListID"), Me.Eval("Title"), Me.Eval("PasswordList"), Me.Eval("LinkID"), Me.Eval("Permissions")), System.Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "LinkID").ToString() = "", "~/images/spacer.gif", "~/images/black-link-16.png"), System.Globalization.CultureInfo.CurrentCulture)
+        CType(target, IAttributeAccessor).SetAttribute("hiddenValues", Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}", Me.Eval("PasswordID"), HttpUtility.HtmlEncode(Me.Eval("Title")), Me.Eval("PasswordListID"), Me.Eval("LinkID")), System.Globalization.CultureInfo.CurrentCulture))
         target.Visible = CBool(IIf(DataBinder.Eval(container.DataItem, "LinkID").ToString() Is DBNull.Value Or DataBinder.Eval(container.DataItem, "LinkID").ToString() = "", "false", "true"))
     End Sub
 
