@@ -5,6 +5,7 @@ Imports Telerik.Web.UI
 
 Public Class passwords_shared_default
     Inherits System.Web.UI.Page
+    Implements SessionState.IRequiresSessionState
 
     Protected WithEvents litHead As Literal
     Protected WithEvents Head1 As HtmlHead
@@ -82,6 +83,10 @@ Public Class passwords_shared_default
 
     Protected Shadows Sub WriteUTF8ResourceString(output As HtmlTextWriter, offset As Integer, size As Integer, fAsciiOnly As Boolean)
     End Sub
+
+    ' Mono's System.Web has no Control.ValidateRequestMode, which the page class sets; the request is
+    ' validated as Mono's pages do.
+    Public Shadows Property ValidateRequestMode As ValidateRequestMode
 
     Private ReadOnly Property UserID As String
         Get
