@@ -47,7 +47,10 @@ Public NotInheritable Class PasswordStore
 
     Private Shared Function Query(sql As String, ParamArray values As Object()) As DataTable
         Using connection As SqliteConnection = Open(), command As SqliteCommand = CreateCommand(connection, sql, values)
+            ' Without constraints: the joined rows carry nulls in columns that are keys of their own tables.
             Dim table As New DataTable()
+            Dim tables As New DataSet() With {.EnforceConstraints = False}
+            tables.Tables.Add(table)
             table.Load(command.ExecuteReader())
             Return table
         End Using

@@ -1,22 +1,23 @@
 -- The tables and columns that the home page reads; created when the database file is missing.
+-- BOOLEAN columns are read as Boolean, as the page compares them with True and False.
 CREATE TABLE PasswordLists (
     PasswordListID INTEGER PRIMARY KEY,
     PasswordList TEXT NOT NULL,
     TreePath TEXT NOT NULL DEFAULT '',
     ImageFileName TEXT NOT NULL DEFAULT '',
-    PrivatePasswordList INTEGER NOT NULL DEFAULT 0,
-    PasswordResetEnabled INTEGER NOT NULL DEFAULT 0,
-    ProvideAccessReason INTEGER NOT NULL DEFAULT 0,
-    RequiresCheckOut INTEGER NOT NULL DEFAULT 0,
-    ChangeOnCheckin INTEGER NOT NULL DEFAULT 0,
-    PropagatePermissions INTEGER NOT NULL DEFAULT 0,
-    HidePasswords INTEGER NOT NULL DEFAULT 0,
+    PrivatePasswordList BOOLEAN NOT NULL DEFAULT 0,
+    PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0,
+    ProvideAccessReason BOOLEAN NOT NULL DEFAULT 0,
+    RequiresCheckOut BOOLEAN NOT NULL DEFAULT 0,
+    ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0,
+    PropagatePermissions BOOLEAN NOT NULL DEFAULT 0,
+    HidePasswords BOOLEAN NOT NULL DEFAULT 0,
     MinimumLowerCaseCharacters INTEGER NOT NULL DEFAULT 0,
     MinimumNumericCharacters INTEGER NOT NULL DEFAULT 0,
     MinimumSymbolCharacters INTEGER NOT NULL DEFAULT 0,
     MinimumUpperCaseCharacters INTEGER NOT NULL DEFAULT 0,
     PreferredPasswordLength INTEGER NOT NULL DEFAULT 12,
-    RequiresUpperAndLowerCase INTEGER NOT NULL DEFAULT 0,
+    RequiresUpperAndLowerCase BOOLEAN NOT NULL DEFAULT 0,
     CalculationWeightings TEXT NOT NULL DEFAULT ''
 );
 
@@ -77,10 +78,10 @@ CREATE TABLE UserSettings (
     AutoHidePasswords TEXT NOT NULL DEFAULT '',
     AutoHidePasswordsComplexity TEXT NOT NULL DEFAULT '',
     AutoHidePasswordsLength TEXT NOT NULL DEFAULT '',
-    ShowAccountTypeLabel INTEGER NOT NULL DEFAULT 1,
-    ShowTour INTEGER NOT NULL DEFAULT 0,
-    DisableGuidedTour INTEGER NOT NULL DEFAULT 1,
-    PassiveNode INTEGER NOT NULL DEFAULT 0,
+    ShowAccountTypeLabel BOOLEAN NOT NULL DEFAULT 1,
+    ShowTour BOOLEAN NOT NULL DEFAULT 0,
+    DisableGuidedTour BOOLEAN NOT NULL DEFAULT 1,
+    PassiveNode BOOLEAN NOT NULL DEFAULT 0,
     PasswordListID INTEGER NOT NULL DEFAULT 0,
     WebCharts INTEGER NOT NULL DEFAULT 0
 );

@@ -1,0 +1,29 @@
+' The grids and search, for the signed-in user (HALO\jsmith in web.config), with rows put into the database.
+<TestFixture>
+Public Class DataTests
+
+    <OneTimeSetUp>
+    Public Sub AddRows()
+        Site.Sql("INSERT OR IGNORE INTO PasswordLists (PasswordListID, PasswordList, TreePath) VALUES (1, 'Servers', '\Root\'), (2, 'Secret', '\Root\')")
+        Site.Sql("INSERT INTO PasswordACLs (UserID, PasswordListID) VALUES ('HALO\jsmith', 1), ('HALO\other', 2)")
+        Site.Sql("INSERT OR IGNORE INTO Passwords (PasswordID, PasswordListID, Title, UserName) VALUES (1, 1, 'MineTitle', 'mineuser'), (2, 2, 'OtherTitle', 'otheruser'), (3, 1, 'FindMine', 'x'), (4, 2, 'FindOther', 'y')")
+        Site.Sql("INSERT INTO RecentPasswords VALUES ('HALO\jsmith', 1, '2026-01-01'), ('HALO\jsmith', 2, '2026-01-02')")
+    End Sub
+
+    <Test>
+    Public Sub RecentPasswordsShowOnlyListsTheUserHasPermissionsOn()
+        Dim page As String = New Browser().Get()
+        Assert.That(page, Does.Contain("MineTitle"))
+        Assert.That(page, Does.Not.Contain("OtherTitle"))
+    End Sub
+
+    <Test>
+    Public Sub SearchFindsTheUsersMatchingPasswordsOnly()
+        Dim browser As New Browser()
+        Assert.That(browser.Get(), Does.Not.Contain("FindMine"))
+        Dim page As String = browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "find")
+        Assert.That(page, Does.Contain("FindMine"))
+        Assert.That(page, Does.Not.Contain("FindOther"))
+    End Sub
+
+End Class
