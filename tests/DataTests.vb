@@ -26,4 +26,22 @@ Public Class DataTests
         Assert.That(page, Does.Not.Contain("FindOther"))
     End Sub
 
+    <Test>
+    Public Sub RowMenuToggleFavoriteChangesThatRowsPassword()
+        Dim browser As New Browser()
+        browser.Get()
+        Dim before As Long = Site.Sql("SELECT count(*) FROM FavoritePasswords WHERE UserID = 'HALO\jsmith' AND PasswordID = 1")
+        Dim page As String = browser.PostBack("RecentPasswordsDock$RecentPasswordsGrid$r0$RecentPasswordsRadMenu", "0:6")
+        Assert.That(Site.Sql("SELECT count(*) FROM FavoritePasswords WHERE UserID = 'HALO\jsmith' AND PasswordID = 1"), [Is].EqualTo(1 - before))
+    End Sub
+
+    <Test>
+    Public Sub AuditClickAddsOneAuditRow()
+        Dim browser As New Browser()
+        browser.Get()
+        Dim before As Long = Site.Sql("SELECT count(*) FROM AuditEvents WHERE PasswordID = 1")
+        browser.PostBack("AddAuditLink", "", "PasswordID", "1")
+        Assert.That(Site.Sql("SELECT count(*) FROM AuditEvents WHERE UserID = 'HALO\jsmith' AND PasswordID = 1"), [Is].EqualTo(before + 1))
+    End Sub
+
 End Class
