@@ -33,4 +33,11 @@ Public Class GridTests
         Assert.That(page, Does.Not.Contain("GridAlpha"))
     End Sub
 
+    <Test>
+    Public Sub EmptyGridShowsItsNoRecordsText()
+        Dim browser As New Browser()
+        browser.Get()
+        Assert.That(browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "nothing matches this"), Does.Contain("No records found or you must enter some search c"))
+    End Sub
+
 End Class
