@@ -40,4 +40,16 @@ Public Class GridTests
         Assert.That(browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "nothing matches this"), Does.Contain("No records found or you must enter some search c"))
     End Sub
 
+    <Test>
+    Public Sub PagerShowsTheNextTenRows()
+        For i As Integer = 0 To 10
+            Site.Sql("INSERT INTO Passwords (PasswordID, PasswordListID, Title) VALUES (@ID, 3, @Title)", "@ID", 100 + i, "@Title", "PageRow" & i.ToString("00"))
+        Next
+        Dim browser As New Browser()
+        browser.Get()
+        Assert.That(browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "pagerow"), Does.Contain("PageRow09").And.Not.Contain("PageRow10"))
+        Dim page As String = browser.PostBack("SearchPasswordsDock$SearchPasswordsGrid", "Page$1")
+        Assert.That(page, Does.Contain("PageRow10").And.Not.Contain("PageRow00"))
+    End Sub
+
 End Class
