@@ -44,4 +44,12 @@ Public Class DataTests
         Assert.That(Site.Sql("SELECT count(*) FROM AuditEvents WHERE UserID = 'HALO\jsmith' AND PasswordID = 1"), [Is].EqualTo(before + 1))
     End Sub
 
+    <Test>
+    Public Sub NewSessionLoadsTheUsersSettings()
+        Site.Sql("INSERT OR REPLACE INTO UserSettings (UserID, AutoHidePasswords, ShowTour, DisableGuidedTour) VALUES ('HALO\jsmith', '4242', 1, 0)")
+        Dim page As String = New Browser().Get()
+        Site.Sql("DELETE FROM UserSettings")
+        Assert.That(page, Does.Contain("timeOutValue = parseInt(4242").And.Contain("viewtour.aspx"))
+    End Sub
+
 End Class
