@@ -24,6 +24,7 @@ Public Class DataTests
         Dim page As String = browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "find")
         Assert.That(page, Does.Contain("FindMine"))
         Assert.That(page, Does.Not.Contain("FindOther"))
+        Assert.That(browser.PostBack("", "", "SearchPasswordsDock$EraseButton.x", "1", "SearchPasswordsDock$EraseButton.y", "1"), Does.Not.Contain("FindMine"))
     End Sub
 
     <Test>
