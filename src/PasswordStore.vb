@@ -80,7 +80,7 @@ Public NotInheritable Class PasswordStore
     End Function
 
     Public Shared Function FavoritePasswordLists(userID As String) As DataTable
-        Return Query("SELECT l.PasswordListID, l.PasswordList, l.TreePath, l.ImageFileName AS PL_ImageFileName FROM FavoritePasswordLists fl " &
+        Return Query("SELECT l.PasswordListID, l.PasswordList, l.TreePath, l.ImageFileName FROM FavoritePasswordLists fl " &
                      "JOIN PasswordLists l ON l.PasswordListID = fl.PasswordListID " &
                      "WHERE fl.UserID = @UserID AND EXISTS (SELECT 1 FROM PasswordACLs a WHERE a.PasswordListID = l.PasswordListID AND a.UserID = @UserID) " &
                      "ORDER BY l.PasswordList", "@UserID", userID)

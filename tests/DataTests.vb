@@ -53,4 +53,15 @@ Public Class DataTests
         Assert.That(page, Does.Contain("timeOutValue = parseInt(4242").And.Contain("viewtour.aspx"))
     End Sub
 
+    <Test>
+    Public Sub FavoritePasswordListsShowOnlyPermittedListsAndToggleOff()
+        Site.Sql("INSERT INTO FavoritePasswordLists VALUES ('HALO\jsmith', 1), ('HALO\jsmith', 2)")
+        Dim browser As New Browser()
+        Dim page As String = browser.Get()
+        Dim grid As String = page.Substring(page.IndexOf("FavoritePasswordListsDock_FavoritePasswordListsGrid"))
+        Assert.That(grid, Does.Contain("Servers").And.Not.Contain("Secret"))
+        browser.PostBack("FavoritePasswordListsDock$FavoritePasswordListsGrid$r0$FavoritePasswordListsRadMenu", "0:0")
+        Assert.That(Site.Sql("SELECT count(*) FROM FavoritePasswordLists WHERE PasswordListID = 1"), [Is].EqualTo(0))
+    End Sub
+
 End Class
