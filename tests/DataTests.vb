@@ -64,4 +64,13 @@ Public Class DataTests
         Assert.That(Site.Sql("SELECT count(*) FROM FavoritePasswordLists WHERE PasswordListID = 1"), [Is].EqualTo(0))
     End Sub
 
+    <Test>
+    Public Sub FavoritePasswordsShowOnlyPermittedPasswords()
+        Site.Sql("INSERT INTO FavoritePasswords (UserID, PasswordID) VALUES ('HALO\jsmith', 1), ('HALO\jsmith', 2)")
+        Dim page As String = New Browser().Get()
+        Dim start As Integer = page.IndexOf("FavoritePasswordsDock_FavoritePasswordsGrid")
+        Dim grid As String = page.Substring(start, page.IndexOf("FavoritePasswordListsDock") - start)
+        Assert.That(grid, Does.Contain("MineTitle").And.Not.Contain("OtherTitle"))
+    End Sub
+
 End Class
