@@ -21,7 +21,7 @@ Public Class DataTests
     Public Sub SearchFindsTheUsersMatchingPasswordsOnly()
         Dim browser As New Browser()
         Assert.That(browser.Get(), Does.Not.Contain("FindMine"))
-        Dim page As String = browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "find")
+        Dim page As String = browser.Search("find")
         Assert.That(page, Does.Contain("FindMine"))
         Assert.That(page, Does.Not.Contain("FindOther"))
         Assert.That(browser.PostBack("", "", "SearchPasswordsDock$EraseButton.x", "1", "SearchPasswordsDock$EraseButton.y", "1"), Does.Not.Contain("FindMine"))

@@ -12,7 +12,7 @@ Public Class GridTests
     Private Function Search() As Browser
         Dim browser As New Browser()
         browser.Get()
-        browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "grid")
+        browser.Search("grid")
         Return browser
     End Function
 
@@ -37,7 +37,7 @@ Public Class GridTests
     Public Sub EmptyGridShowsItsNoRecordsText()
         Dim browser As New Browser()
         browser.Get()
-        Assert.That(browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "nothing matches this"), Does.Contain("No records found or you must enter some search c"))
+        Assert.That(browser.Search("nothing matches this"), Does.Contain("No records found or you must enter some search c"))
     End Sub
 
     <Test>
@@ -47,7 +47,7 @@ Public Class GridTests
         Next
         Dim browser As New Browser()
         browser.Get()
-        Assert.That(browser.PostBack("", "", "SearchPasswordsDock$RadComboBox1", "pagerow"), Does.Contain("PageRow09").And.Not.Contain("PageRow10"))
+        Assert.That(browser.Search("pagerow"), Does.Contain("PageRow09").And.Not.Contain("PageRow10"))
         Dim page As String = browser.PostBack("SearchPasswordsDock$SearchPasswordsGrid", "Page$1")
         Assert.That(page, Does.Contain("PageRow10").And.Not.Contain("PageRow00"))
     End Sub

@@ -57,6 +57,11 @@ Public Class Browser
         Return Page
     End Function
 
+    ' Types the text into the search box and posts the page back, as the box's AutoPostBack does.
+    Public Function Search(text As String) As String
+        Return PostBack("", "", "SearchPasswordsDock$RadComboBox1", text)
+    End Function
+
     ' Posts the form back as __doPostBack(target, argument) does, with the given fields changed.
     Public Function PostBack(target As String, argument As String, ParamArray fields As String()) As String
         Dim form As New Dictionary(Of String, String)
