@@ -5,7 +5,17 @@ Imports Telerik.Web.UI
 
 Public Class passwords_shared_default
     Inherits System.Web.UI.Page
-    Implements SessionState.IRequiresSessionState
+    Implements SessionState.IRequiresSessionState, IHttpAsyncHandler
+
+    ' The runtime's VB page class for the Async="true" markup (default.aspx) declares IHttpAsyncHandler
+    ' but writes these two methods without Implements clauses; it reuses this mapping.
+    Public Overridable Function BeginProcessRequest(context As HttpContext, cb As AsyncCallback, extraData As Object) As IAsyncResult Implements IHttpAsyncHandler.BeginProcessRequest
+        Return AsyncPageBeginProcessRequest(context, cb, extraData)
+    End Function
+
+    Public Overridable Sub EndProcessRequest(result As IAsyncResult) Implements IHttpAsyncHandler.EndProcessRequest
+        AsyncPageEndProcessRequest(result)
+    End Sub
 
     Protected WithEvents litHead As Literal
     Protected WithEvents Head1 As HtmlHead

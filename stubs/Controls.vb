@@ -64,6 +64,7 @@ Namespace Telerik.Web.UI
         Public Property RenderingMode As RenderMode
     End Class
 
+    <ParseChildren(False), PersistChildren(True)>
     Public Class RadDockZone
         Inherits WebControl
         Public Sub New()
@@ -80,11 +81,13 @@ Namespace Telerik.Web.UI
             MyBase.New(HtmlTextWriterTag.Div)
         End Sub
 
+        <TemplateInstance(TemplateInstance.Single)>
         Public Property ContentTemplate As ITemplate
         Public Property Title As String = ""
         Public Property DockMode As DockMode
         Public Property DockHandle As DockHandle
         Public Property DefaultCommands As Dock.DefaultCommands
+        <ComponentModel.TypeConverter(GetType(StringArrayConverter))>
         Public Property AllowedZones As String()
 
         Protected Overrides Sub OnInit(e As EventArgs)

@@ -1,0 +1,2 @@
+<%@ Control Language="VB" %>
+<%-- TextTemplatePicker: a part of the larger program that src/default.aspx registers but does not use; empty here. --%>
