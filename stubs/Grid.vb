@@ -101,7 +101,27 @@ Namespace Telerik.Web.UI
         Inherits List(Of GridColumn)
     End Class
 
+    ' The markup may give NoRecordsTemplate as plain text in an attribute: it becomes a template of that text.
+    <ComponentModel.TypeConverter(GetType(TextTemplate.Converter))>
+    Public Class TextTemplate
+        Implements ITemplate
+        Public Text As String
+        Public Sub InstantiateIn(container As Control) Implements ITemplate.InstantiateIn
+            container.Controls.Add(New LiteralControl(HttpUtility.HtmlEncode(Text)))
+        End Sub
+        Public Class Converter
+            Inherits ComponentModel.TypeConverter
+            Public Overrides Function CanConvertFrom(context As ComponentModel.ITypeDescriptorContext, sourceType As Type) As Boolean
+                Return sourceType Is GetType(String)
+            End Function
+            Public Overrides Function ConvertFrom(context As ComponentModel.ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object) As Object
+                Return New TextTemplate With {.Text = CStr(value)}
+            End Function
+        End Class
+    End Class
+
     Public Class GridTableView
+        <ComponentModel.TypeConverter(GetType(TextTemplate.Converter))>
         Public Property NoRecordsTemplate As ITemplate
         Public Property DataKeyNames As String() = New String() {}
         Public Property ClientDataKeyNames As String() = New String() {}

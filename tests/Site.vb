@@ -8,6 +8,7 @@ Imports Mono.Data.Sqlite
 <SetUpFixture>
 Public Class Site
     Public Const Url As String = "http://127.0.0.1:8181/passwords/shared/default.aspx"
+    Public Const MarkupUrl As String = "http://127.0.0.1:8181/default.aspx"
     Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", ".."))
     Private Shared server As Process
 
@@ -52,8 +53,8 @@ Public Class Browser
     Private ReadOnly client As New HttpClient(New HttpClientHandler() With {.CookieContainer = New Net.CookieContainer()})
     Public Page As String = ""
 
-    Public Function [Get]() As String
-        Page = client.GetStringAsync(Site.Url).Result
+    Public Function [Get](Optional url As String = Site.Url) As String
+        Page = client.GetStringAsync(url).Result
         Return Page
     End Function
 
