@@ -109,7 +109,7 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBinding__control346(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As WebControls.Image = CType(sender, WebControls.Image)
         Dim Container As GridItem = CType(target.BindingContainer, GridItem)
-        target.ImageUrl = Convert.ToString(GetPasswordStrengthImage(HttpUtility.HtmlEncode(Me.Eval("Password").ToString()), CStr(Me.Eval("MinimumLowerCaseCharacters")), CStr(Me.Eval("MinimumNumericCharacters")), CStr(Me.Eval("MinimumSymbolCharacters")), CStr(Me.Eval("MinimumUpperCaseCharacters")), CStr(Me.Eval("PreferredPasswordLength")), CStr(Me.Eval("RequiresUpperAndLowerCase")), CStr(Me.Eval("CalculationWeightings"))), CultureInfo.CurrentCulture)
+        target.ImageUrl = Convert.ToString(GetPasswordStrengthImage(Me.Eval("Password").ToString(), CStr(Me.Eval("MinimumLowerCaseCharacters")), CStr(Me.Eval("MinimumNumericCharacters")), CStr(Me.Eval("MinimumSymbolCharacters")), CStr(Me.Eval("MinimumUpperCaseCharacters")), CStr(Me.Eval("PreferredPasswordLength")), CStr(Me.Eval("RequiresUpperAndLowerCase")), CStr(Me.Eval("CalculationWeightings"))), CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

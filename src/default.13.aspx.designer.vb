@@ -48,11 +48,11 @@ Partial Public Class passwords_shared_default_aspx
 
     Private Sub __RenderRadCodeBlock4(ByVal __w As Global.System.Web.UI.HtmlTextWriter, ByVal parameterContainer As Global.System.Web.UI.Control)
         __w.Write(vbCrLf & "        <script type=""text/javascript"">" & vbCrLf & vbCrLf & "            var UserID = '")
-        __w.Write(Session("UserID").Replace("\", "¿"))
+        __w.Write(Global.System.Web.HttpUtility.JavaScriptStringEncode(Session("UserID").Replace("\", "¿")))
         __w.Write("';" & vbCrLf & "            var PasswordListID = '")
-        __w.Write(Session("PasswordListID"))
+        __w.Write(Global.System.Web.HttpUtility.JavaScriptStringEncode(Session("PasswordListID")))
         __w.Write("';" & vbCrLf & "            var WebCharts = '")
-        __w.Write(Session("WebCharts"))
+        __w.Write(Global.System.Web.HttpUtility.JavaScriptStringEncode(Session("WebCharts")))
         Me.WriteUTF8ResourceString(__w, 24128, 3444, True)
     End Sub
 

@@ -32,7 +32,7 @@ Partial Public Class passwords_shared_default_aspx
         container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
 
         target.ImageUrl = Global.System.Convert.ToString(GetPasswordStrengthImage(
-        Global.System.Web.HttpUtility.HtmlEncode(Eval("Password").ToString()),
+        Eval("Password").ToString(),
         CType(Eval("MinimumLowerCaseCharacters"), String),
         CType(Eval("MinimumNumericCharacters"), String),
         CType(Eval("MinimumSymbolCharacters"), String),

@@ -145,7 +145,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
 
-        target.SetDataBoundString(0, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"TreePath").ToString()) Is System.DBNull.Value Or System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"TreePath").ToString()) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(ReturnFullTreePath(Eval("TreePath"),Eval("PasswordList"))))  ,System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"TreePath").ToString()) Is System.DBNull.Value Or System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"TreePath").ToString()) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(ReturnFullTreePath(Eval("TreePath").ToString(),Eval("PasswordList").ToString())))  ,System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
 

@@ -32,4 +32,31 @@ Public Class PageTests
         End Try
     End Sub
 
+    ' A user ID with a quote, set in web.config for the sign-in stand-in, stays inside the page script's string.
+    <Test>
+    Public Sub SessionValuesStayInsideThePageScriptStrings()
+        Dim config As String = IO.Path.Combine(Site.Root, "site", "web.config")
+        Dim original As String = IO.File.ReadAllText(config)
+        Try
+            IO.File.WriteAllText(config, original.Replace("HALO\jsmith", "HALO\o'brien"))
+            Assert.That(PageSignedInAs("HALO¿o"), Does.Contain("var UserID = 'HALO¿o\u0027brien';"))
+        Finally
+            IO.File.WriteAllText(config, original)
+            PageSignedInAs("HALO¿jsmith")
+        End Try
+    End Sub
+
+    ' Gets the page on new sessions until the site, restarted for its changed web.config, signs in the user.
+    Private Function PageSignedInAs(user As String) As String
+        Dim deadline As Date = Date.Now.AddSeconds(30)
+        Dim page As String = ""
+        Do
+            Try
+                page = New Browser().Get()
+            Catch ex As AggregateException
+            End Try
+        Loop Until page.Contains("var UserID = '" & user) OrElse Date.Now > deadline
+        Return page
+    End Function
+
 End Class
