@@ -39,24 +39,11 @@ Public Class PageTests
         Dim original As String = IO.File.ReadAllText(config)
         Try
             IO.File.WriteAllText(config, original.Replace("HALO\jsmith", "HALO\o'brien"))
-            Assert.That(PageSignedInAs("HALO¿o"), Does.Contain("var UserID = 'HALO¿o\u0027brien';"))
+            Assert.That(Site.PageContaining("var UserID = 'HALO¿o", 30), Does.Contain("var UserID = 'HALO¿o\u0027brien';"))
         Finally
             IO.File.WriteAllText(config, original)
-            PageSignedInAs("HALO¿jsmith")
+            Site.PageContaining("var UserID = 'HALO¿jsmith", 30)
         End Try
     End Sub
-
-    ' Gets the page on new sessions until the site, restarted for its changed web.config, signs in the user.
-    Private Function PageSignedInAs(user As String) As String
-        Dim deadline As Date = Date.Now.AddSeconds(30)
-        Dim page As String = ""
-        Do
-            Try
-                page = New Browser().Get()
-            Catch ex As AggregateException
-            End Try
-        Loop Until page.Contains("var UserID = '" & user) OrElse Date.Now > deadline
-        Return page
-    End Function
 
 End Class

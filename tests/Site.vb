@@ -19,16 +19,23 @@ Public Class Site
         start.EnvironmentVariables("PORT") = "8181"
         start.EnvironmentVariables("FASTCGI_PORT") = "9191"
         server = Process.Start(start)
-        Dim deadline As Date = Date.Now.AddSeconds(90)
+        If Not PageContaining("TitleLabel", 90).Contains("TitleLabel") Then Assert.Fail("the site did not start")
+    End Sub
+
+    ' Gets the page on new sessions until it contains the text or the seconds are up; returns the last page got.
+    Public Shared Function PageContaining(text As String, seconds As Integer) As String
+        Dim deadline As Date = Date.Now.AddSeconds(seconds)
+        Dim page As String = ""
         Do
             Try
-                If New Browser().Get().Contains("TitleLabel") Then Return
+                page = New Browser().Get()
+                If page.Contains(text) Then Return page
             Catch ex As AggregateException
             End Try
             Threading.Thread.Sleep(1000)
         Loop While Date.Now < deadline
-        Assert.Fail("the site did not start")
-    End Sub
+        Return page
+    End Function
 
     <OneTimeTearDown>
     Public Sub StopSite()
