@@ -23,12 +23,16 @@ Public Class Site
     End Sub
 
     ' Gets the page on new sessions until it contains the text or the seconds are up; returns the last page got.
+    ' A request that reaches the server while it unloads the site after a change to web.config is never
+    ' answered, so each request is given up after 10 seconds.
     Public Shared Function PageContaining(text As String, seconds As Integer) As String
         Dim deadline As Date = Date.Now.AddSeconds(seconds)
         Dim page As String = ""
         Do
             Try
-                page = New Browser().Get()
+                Using client As New HttpClient() With {.Timeout = TimeSpan.FromSeconds(10)}
+                    page = client.GetStringAsync(Url).Result
+                End Using
                 If page.Contains(text) Then Return page
             Catch ex As AggregateException
             End Try
