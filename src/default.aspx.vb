@@ -1,435 +1,219 @@
-' Builds the cell templates for the tree path, user name, description and account type columns of
-' a password grid, plus a cell holding the record's web-address link. Each column's ItemTemplate
-' points at a build method that the grid calls once per row to fill that row's cell with literals,
-' links, divs and images. Each data-dependent child hooks its DataBinding event, and when the grid
-' binds the row, the handler reads named fields (TreePath, PasswordList, PasswordID,
-' PasswordListID, UserName, Title, Description, ImageFileName, AccountType, URL) from the row's
-' data item and writes them, HTML-encoded, into markup or attributes. Child order matters where a
-' render delegate reads children by index.
-Imports System.Globalization
-Imports System.Web
-Imports System.Web.UI
-Imports System.Web.UI.HtmlControls
-Imports System.Web.UI.WebControls
+' Code-behind of the home page (~/passwords/shared/default.aspx): the controls that the compiled
+' page class assigns, and the members it calls. The grids are fed from PasswordStore for the
+' signed-in user in Session("UserID").
 Imports Telerik.Web.UI
 
-Namespace ASP
-Partial Public Class passwords_shared_default_aspx
-    Inherits Global.passwords_shared_default
+Public Class passwords_shared_default
+    Inherits System.Web.UI.Page
+    Implements SessionState.IRequiresSessionState, IHttpAsyncHandler
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control211() As DataBoundLiteralControl
-        ' One static slot and one data-bound slot, but no static string is ever set, so the
-        ' rendered text is just the bound value.
-        Dim literal As New DataBoundLiteralControl(1, 1)
-        ' The handler runs when the grid binds this row, so the literal stays empty until then.
-        AddHandler literal.DataBinding, AddressOf __DataBind__control211
-        Return literal
+    ' The runtime's VB page class for the Async="true" markup (default.aspx) declares IHttpAsyncHandler
+    ' but writes these two methods without Implements clauses; it reuses this mapping.
+    Public Overridable Function BeginProcessRequest(context As HttpContext, cb As AsyncCallback, extraData As Object) As IAsyncResult Implements IHttpAsyncHandler.BeginProcessRequest
+        Return AsyncPageBeginProcessRequest(context, cb, extraData)
     End Function
 
-    Public Sub __DataBind__control211(ByVal sender As Object, ByVal e As EventArgs)
-        Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        ' BindingContainer is the grid row (GridItem) holding this literal, and its DataItem is
-        ' that row's record. The page-level Eval calls read the same record through the current
-        ' data-binding context.
-        Dim container As GridItem = CType(literal.BindingContainer, GridItem)
-        ' An empty TreePath renders a non-breaking space so the link still has clickable text.
-        ' Otherwise the text comes from ReturnFullTreePath given TreePath and PasswordList,
-        ' HTML-encoded before output.
-        literal.SetDataBoundString(0, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "TreePath").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "TreePath").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(ReturnFullTreePath(Eval("TreePath").ToString(), Eval("PasswordList").ToString()))), CultureInfo.CurrentCulture))
+    Public Overridable Sub EndProcessRequest(result As IAsyncResult) Implements IHttpAsyncHandler.EndProcessRequest
+        AsyncPageEndProcessRequest(result)
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control210() As LinkButton
-        Dim button As New LinkButton()
-        ' Setting TemplateControl to the page makes relative paths and the theme skin resolve
-        ' against this page rather than the grid.
-        button.TemplateControl = Me
-        button.ApplyStyleSheetSkin(Me)
-        button.ID = "TreePathLinkButton2"
-        button.CssClass = "GridHyperlink"
-        ' Clicking raises the grid's item command with this name, carrying the CommandArgument set
-        ' at bind time.
-        button.CommandName = "NavViaTreePath"
-        ' The link text is a data-bound literal added as the button's only parsed child, so it
-        ' renders inside the anchor.
-        Dim literal As DataBoundLiteralControl = __BuildControl__control211()
-        Dim parser As IParserAccessor = button
-        parser.AddParsedSubObject(literal)
-        AddHandler button.DataBinding, AddressOf __DataBinding__control210
-        Return button
+    Protected WithEvents litHead As Literal
+    Protected WithEvents Head1 As HtmlHead
+    Protected WithEvents form1 As HtmlForm
+    Protected WithEvents RadCodeBlock1 As RadCodeBlock
+    Protected WithEvents RadCodeBlock4 As RadCodeBlock
+    Protected WithEvents RadScriptManager1 As RadScriptManager
+    Protected WithEvents RadFilter1 As RadFilter
+    Protected WithEvents RadAjaxManager1 As RadAjaxManager
+    Protected WithEvents MainPanel As RadAjaxPanel
+    Protected WithEvents PasswordsPanel As RadAjaxPanel
+    Protected WithEvents RecentPasswordsPanel As RadAjaxPanel
+    Protected WithEvents FavoritesPanel As RadAjaxPanel
+    Protected WithEvents FavoritePasswordListsPanel As RadAjaxPanel
+    Protected WithEvents ChartPanel As RadAjaxPanel
+    Protected WithEvents TitleLabel As Label
+    Protected WithEvents StatisticsLabel As Label
+    Protected WithEvents ScreenOptionsIcon As HtmlImage
+    Protected WithEvents ScreenOptionsButton As LinkButton
+    Protected WithEvents RadComboBox1 As RadTextBox
+    Protected WithEvents LoadingAnimation As Image
+    Protected WithEvents Image2 As Image
+    Protected WithEvents Image3 As Image
+    Protected WithEvents Image4 As Image
+    Protected WithEvents Image7 As Image
+    Protected WithEvents SearchButton As ImageButton
+    Protected WithEvents EraseButton As ImageButton
+    Protected WithEvents Img1 As ImageButton
+    Protected WithEvents RadDockLayout1 As RadDockLayout
+    Protected WithEvents RadDockColumn1 As HtmlTableCell
+    Protected WithEvents RadDockColumn2 As HtmlTableCell
+    Protected WithEvents Zone1 As RadDockZone
+    Protected WithEvents Zone2 As RadDockZone
+    Protected WithEvents Zone3 As RadDockZone
+    Protected WithEvents Zone4 As RadDockZone
+    Protected WithEvents SearchPasswordsDock As RadDock
+    Protected WithEvents RecentPasswordsDock As RadDock
+    Protected WithEvents FavoritePasswordsDock As RadDock
+    Protected WithEvents FavoritePasswordListsDock As RadDock
+    Protected WithEvents outerPageContainer As HtmlGenericControl
+    Protected WithEvents SearchResults_Div As HtmlGenericControl
+    Protected WithEvents RecentPasswords_Div As HtmlGenericControl
+    Protected WithEvents Favorites_Div As HtmlGenericControl
+    Protected WithEvents FavoritePasswordLists_Div As HtmlGenericControl
+    Protected WithEvents Statistics_Div As HtmlGenericControl
+    Protected WithEvents SearchPasswordsGrid As RadGrid
+    Protected WithEvents RecentPasswordsGrid As RadGrid
+    Protected WithEvents FavoritePasswordsGrid As RadGrid
+    Protected WithEvents FavoritePasswordListsGrid As RadGrid
+    Protected WithEvents graphType As TextBox
+    Protected WithEvents graphStacked As TextBox
+    Protected WithEvents graphStyle As TextBox
+    Protected WithEvents TheValue As TextBox
+    Protected WithEvents ObjectID As TextBox
+    Protected WithEvents ObjectValue As TextBox
+    Protected WithEvents PasswordID As TextBox
+    Protected WithEvents GetValueButton As LinkButton
+    Protected WithEvents OneTimeAccessButton As LinkButton
+    Protected WithEvents RefreshChartButton As LinkButton
+    Protected WithEvents hiddenPasswordField As HtmlInputHidden
+    Protected WithEvents AddAuditLink As HtmlAnchor
+
+    ' The page's literal HTML lives in a compiled string resource that is not part of this source.
+    ' These stand in for the page's reads of it, so that those pieces of the page render nothing.
+    Protected Shadows Function ReadStringResource() As Object
+        Return Nothing
     End Function
 
-    Public Sub __DataBinding__control210(ByVal sender As Object, ByVal e As EventArgs)
-        Dim button As LinkButton = CType(sender, LinkButton)
-        Dim container As GridItem = CType(button.BindingContainer, GridItem)
-        ' Joins the two ids with ¿ as separator; for example PasswordID 42 and PasswordListID 7
-        ' give "42¿7", which the NavViaTreePath command handler must split on ¿ to recover both.
-        button.CommandArgument = Convert.ToString(String.Format("{0}¿{1}", Eval("PasswordID"), Eval("PasswordListID")), CultureInfo.CurrentCulture)
+    Protected Shadows Sub SetStringResourcePointer(stringResourcePointer As Object, maxResourceOffset As Integer)
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Sub __BuildControl__control209(ByVal __ctrl As Control)
-        Dim parser As IParserAccessor = __ctrl
-        ' Whitespace literals keep the markup layout, putting the link button at index 1 of the
-        ' cell's controls.
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                        "))
-        Dim button As LinkButton = __BuildControl__control210()
-        parser.AddParsedSubObject(button)
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                    "))
-    End Sub
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Sub __BuildControl__control212(ByVal __ctrl As TableItemStyle)
-    End Sub
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control208() As GridTemplateColumn
-        Dim column As New GridTemplateColumn()
-        ' The builder calls __BuildControl__control209 once per row with that row's cell as the
-        ' container. Passing Nothing for the extract method means no values are pulled back out of
-        ' the template for two-way binding.
-        column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control209), Nothing)
-        column.DataField = "TreePath"
-        column.UniqueName = "TreePath"
-        column.SortExpression = "TreePath"
-        column.HeaderText = "Tree Path"
-        column.DataType = GetType(String)
-        ' With AutoPostBackOnFilter, changing the filter text posts back at once, and the default
-        ' filter matches rows whose TreePath contains the typed text.
-        column.AutoPostBackOnFilter = True
-        column.CurrentFilterFunction = GridKnownFunction.Contains
-        __BuildControl__control212(column.ItemStyle)
-        Return column
+    Protected Shadows Function CreateResourceBasedLiteralControl(offset As Integer, size As Integer, fAsciiOnly As Boolean) As LiteralControl
+        Return New LiteralControl()
     End Function
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control216() As DataBoundLiteralControl
-        ' Renders as static 0, the bound user name, then static 1, so the name sits inside a
-        ' left-floated div that the static strings open and close.
-        Dim literal As New DataBoundLiteralControl(2, 1)
-        literal.SetStaticString(0, vbCrLf & "                                                                            <div style=""margin-right: 16px; float: left;"">" & vbCrLf & "                                                                                ")
-        literal.SetStaticString(1, vbCrLf & "                                                                            </div>" & vbCrLf & vbCrLf & "                                                                            ")
-        AddHandler literal.DataBinding, AddressOf __DataBind__control216
-        Return literal
+    Protected Shadows Sub WriteUTF8ResourceString(output As HtmlTextWriter, offset As Integer, size As Integer, fAsciiOnly As Boolean)
+    End Sub
+
+    ' Mono's System.Web has no Control.ValidateRequestMode, which the page class sets; the request is
+    ' validated as Mono's pages do.
+    Public Shadows Property ValidateRequestMode As ValidateRequestMode
+
+    Private ReadOnly Property UserID As String
+        Get
+            Return CStr(Session("UserID"))
+        End Get
+    End Property
+
+    ' The path of the folders that hold a password list, followed by the list itself.
+    Public Function ReturnFullTreePath(TreePath As String, PasswordList As String) As String
+        Return TreePath.TrimEnd("\"c) & "\" & PasswordList
     End Function
 
-    Public Sub __DataBind__control216(ByVal sender As Object, ByVal e As EventArgs)
-        Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        Dim container As GridItem = CType(literal.BindingContainer, GridItem)
-        ' An empty UserName becomes a non-breaking space, otherwise the encoded name is written.
-        literal.SetDataBoundString(0, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "UserName").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("UserName").ToString())), CultureInfo.CurrentCulture))
-    End Sub
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control218() As DataBoundLiteralControl
-        ' Three static and two bound slots interleave as static 0, bound 0, static 1, bound 1,
-        ' static 2. The first bound value fills the id attribute and the second fills
-        ' commandargument.
-        Dim literal As New DataBoundLiteralControl(3, 2)
-        literal.SetStaticString(0, vbCrLf & "                                                                                <div class=""multiple"" style=""margin-top: 2px;"" id=""")
-        literal.SetStaticString(1, """ clipValue="""" commandargument=""")
-        literal.SetStaticString(2, """ title=""Copy UserName to clipboard"">")
-        AddHandler literal.DataBinding, AddressOf __DataBind__control218
-        Return literal
+    Public Function MaskPassword(Password As String) As String
+        Return New String("*"c, 8)
     End Function
 
-    Public Sub __DataBind__control218(ByVal sender As Object, ByVal e As EventArgs)
-        Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        Dim container As GridItem = CType(literal.BindingContainer, GridItem)
-        ' The id attribute holds the user name after the XOREncryption helper is applied with the
-        ' fixed key string shown.
-        literal.SetDataBoundString(0, Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Eval("UserName").ToString()), CultureInfo.CurrentCulture))
-        ' Packs seven ¿-separated fields: the literal word UserName, then Title, Description,
-        ' PasswordID, PasswordList, PasswordListID and UserName. Text fields are HTML-encoded
-        ' because they land inside an attribute, while the two ids are written as they are.
-        literal.SetDataBoundString(1, Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", "UserName", HttpUtility.HtmlEncode(Eval("Title").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString()), Eval("PasswordID"), HttpUtility.HtmlEncode(Eval("PasswordList")), Eval("PasswordListID"), HttpUtility.HtmlEncode(Eval("UserName").ToString())), CultureInfo.CurrentCulture))
-    End Sub
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control217() As HtmlGenericControl
-        Dim div As New HtmlGenericControl("div")
-        ' Every row gets a div with this same ID, and Web Forms makes the client id unique per row
-        ' from the grid item's naming container.
-        div.ID = "d_clip_container"
-        Dim literal As DataBoundLiteralControl = __BuildControl__control218()
-        Dim parser As IParserAccessor = div
-        parser.AddParsedSubObject(literal)
-        AddHandler div.DataBinding, AddressOf __DataBinding__control217
-        Return div
+    Public Function GetPasswordStrengthText2(Password As String) As String
+        Dim score As Integer = If(Password.Length >= 8, 1, 0) + If(Password.Length >= 12, 1, 0)
+        For Each characterClass As Func(Of Char, Boolean) In {AddressOf Char.IsLower, AddressOf Char.IsUpper, AddressOf Char.IsDigit, Function(c) Not Char.IsLetterOrDigit(c)}
+            If Password.Any(characterClass) Then score += 1
+        Next
+        Return If(score <= 2, "Weak", If(score <= 4, "Medium", "Strong"))
     End Function
 
-    Public Sub __DataBinding__control217(ByVal sender As Object, ByVal e As EventArgs)
-        Dim div As HtmlGenericControl = CType(sender, HtmlGenericControl)
-        Dim container As GridItem = CType(div.BindingContainer, GridItem)
-        ' IIf yields the strings "false" or "true" and CBool turns them into Boolean, so the copy
-        ' button is hidden for rows with no user name. A hidden control renders nothing at all.
-        div.Visible = CBool(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "UserName").ToString()) = "", "false", "true"))
-    End Sub
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control215() As HtmlGenericControl
-        Dim div As New HtmlGenericControl("div")
-        div.TemplateControl = Me
-        div.ID = "UserNameWrapper1"
-        CType(div, IAttributeAccessor).SetAttribute("style", "width: 100%;")
-        ' Adds children in this order: the floated name literal, the copy container, then trailing
-        ' whitespace.
-        Dim literal As DataBoundLiteralControl = __BuildControl__control216()
-        Dim clipContainer As HtmlGenericControl
-        Dim parser As IParserAccessor = div
-        parser.AddParsedSubObject(literal)
-        clipContainer = __BuildControl__control217()
-        parser.AddParsedSubObject(clipContainer)
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                            "))
-        Return div
+    ' The strength image, or the weak one where the password falls short of its list's policy.
+    Public Function GetPasswordStrengthImage(Password As String, MinimumLowerCaseCharacters As String, MinimumNumericCharacters As String, MinimumSymbolCharacters As String, MinimumUpperCaseCharacters As String, PreferredPasswordLength As String, RequiresUpperAndLowerCase As String, CalculationWeightings As String) As String
+        Dim meetsPolicy As Boolean = Password.Count(AddressOf Char.IsLower) >= Val(MinimumLowerCaseCharacters) AndAlso
+            Password.Count(AddressOf Char.IsUpper) >= Val(MinimumUpperCaseCharacters) AndAlso
+            Password.Count(AddressOf Char.IsDigit) >= Val(MinimumNumericCharacters) AndAlso
+            Password.Count(Function(c) Not Char.IsLetterOrDigit(c)) >= Val(MinimumSymbolCharacters) AndAlso
+            Password.Length >= Val(PreferredPasswordLength) AndAlso
+            (Val(RequiresUpperAndLowerCase) = 0 OrElse (Password.Any(AddressOf Char.IsLower) AndAlso Password.Any(AddressOf Char.IsUpper)))
+        Return "~/images/strength-" & If(meetsPolicy, GetPasswordStrengthText2(Password), "Weak").ToLowerInvariant() & ".png"
     End Function
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Sub __BuildControl__control214(ByVal __ctrl As Control)
-        Dim parser As IParserAccessor = __ctrl
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                        "))
-        Dim wrapper As HtmlGenericControl = __BuildControl__control215()
-        parser.AddParsedSubObject(wrapper)
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                        </div>" & vbCrLf & "                                                                    "))
+    Private Sub RecentPasswordsGrid_NeedDataSource(sender As Object, e As GridNeedDataSourceEventArgs) Handles RecentPasswordsGrid.NeedDataSource
+        RecentPasswordsGrid.DataSource = PasswordStore.RecentPasswords(UserID)
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control213() As GridTemplateColumn
-        Dim column As New GridTemplateColumn()
-        column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control214), Nothing)
-        column.UniqueName = "UserName"
-        column.DataField = "UserName"
-        column.SortExpression = "UserName"
-        column.HeaderText = "User Name"
-        column.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
-        column.ItemStyle.HorizontalAlign = HorizontalAlign.Left
-        column.AutoPostBackOnFilter = True
-        column.CurrentFilterFunction = GridKnownFunction.Contains
-        ' The column is created hidden, so it shows only if something later sets Visible to true.
-        column.Visible = False
-        Return column
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control221() As DataBoundLiteralControl
-        ' Static 0, the bound description, then static 1, so the description is wrapped in layout
-        ' whitespace.
-        Dim literal As New DataBoundLiteralControl(2, 1)
-        literal.TemplateControl = Me
-        literal.SetStaticString(0, vbCrLf & "                                                                        ")
-        literal.SetStaticString(1, vbCrLf & "                                                                    ")
-        AddHandler literal.DataBinding, AddressOf __DataBind__control221
-        Return literal
-    End Function
-
-    Public Sub __DataBind__control221(ByVal sender As Object, ByVal e As EventArgs)
-        Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        Dim container As GridItem = CType(literal.BindingContainer, GridItem)
-        ' An empty Description becomes a non-breaking space so the cell does not collapse,
-        ' otherwise the encoded description is written.
-        literal.SetDataBoundString(0, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "Description").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "Description").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("Description"))), CultureInfo.CurrentCulture))
+    Private Sub FavoritePasswordsGrid_NeedDataSource(sender As Object, e As GridNeedDataSourceEventArgs) Handles FavoritePasswordsGrid.NeedDataSource
+        FavoritePasswordsGrid.DataSource = PasswordStore.FavoritePasswords(UserID)
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Sub __BuildControl__control220(ByVal __ctrl As Control)
-        Dim literal As DataBoundLiteralControl = __BuildControl__control221()
-        Dim parser As IParserAccessor = __ctrl
-        parser.AddParsedSubObject(literal)
+    Private Sub FavoritePasswordListsGrid_NeedDataSource(sender As Object, e As GridNeedDataSourceEventArgs) Handles FavoritePasswordListsGrid.NeedDataSource
+        FavoritePasswordListsGrid.DataSource = PasswordStore.FavoritePasswordLists(UserID)
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Sub __BuildControl__control222(ByVal __ctrl As TableItemStyle)
+    Private Sub SearchPasswordsGrid_NeedDataSource(sender As Object, e As GridNeedDataSourceEventArgs) Handles SearchPasswordsGrid.NeedDataSource
+        SearchPasswordsGrid.DataSource = PasswordStore.SearchPasswords(UserID, RadComboBox1.Text)
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control219() As GridTemplateColumn
-        Dim column As New GridTemplateColumn()
-        column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control220), Nothing)
-        column.DataField = "Description"
-        column.UniqueName = "Description"
-        column.SortExpression = "Description"
-        column.HeaderText = "Description"
-        column.DataType = GetType(String)
-        column.AutoPostBackOnFilter = True
-        column.CurrentFilterFunction = GridKnownFunction.Contains
-        __BuildControl__control222(column.ItemStyle)
-        Return column
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control225() As System.Web.UI.WebControls.Image
-        ' Per-row icon for the account type, whose URL and tooltip are set at bind time.
-        Dim image As New System.Web.UI.WebControls.Image()
-        image.TemplateControl = Me
-        image.ApplyStyleSheetSkin(Me)
-        image.ID = "AccountTypeImage"
-        image.BorderWidth = New Unit(0.0R, UnitType.Pixel)
-        CType(image, IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
-        AddHandler image.DataBinding, AddressOf __DataBinding__control225
-        Return image
-    End Function
-
-    Public Sub __DataBinding__control225(ByVal sender As Object, ByVal e As EventArgs)
-        Dim image As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
-        Dim container As GridItem = CType(image.BindingContainer, GridItem)
-        ' An empty ImageFileName falls back to the spacer image. Otherwise, for example, "key.png"
-        ' gives "~/images/LookupImages/key.png", which the Image control resolves against the
-        ' application root when rendering.
-        image.ImageUrl = Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "ImageFileName").ToString()) = "", "~/images/spacer.gif", "~/images/LookupImages/" & DataBinder.Eval(container.DataItem, "ImageFileName").ToString()), CultureInfo.CurrentCulture)
-        ' The tooltip shows the encoded account type name.
-        CType(image, IAttributeAccessor).SetAttribute("title", Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "AccountType").ToString()), CultureInfo.CurrentCulture))
+    Private Sub SearchButton_Click(sender As Object, e As ImageClickEventArgs) Handles SearchButton.Click
+        SearchPasswordsGrid.Rebind()
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control226() As DataBoundLiteralControl
-        ' Only static slot 1 is set, so the output is the bound account type followed by a space
-        ' and whitespace.
-        Dim literal As New DataBoundLiteralControl(2, 1)
-        literal.TemplateControl = Me
-        literal.SetStaticString(1, " " & vbCrLf & "                                                                        ")
-        AddHandler literal.DataBinding, AddressOf __DataBind__control226
-        Return literal
-    End Function
-
-    Public Sub __DataBind__control226(ByVal sender As Object, ByVal e As EventArgs)
-        Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        Dim container As GridItem = CType(literal.BindingContainer, GridItem)
-        ' An empty AccountType becomes a non-breaking space, otherwise the encoded value is
-        ' written.
-        literal.SetDataBoundString(0, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "AccountType").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "AccountType").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("AccountType"))), CultureInfo.CurrentCulture))
+    Private Sub RadComboBox1_TextChanged(sender As Object, e As EventArgs) Handles RadComboBox1.TextChanged
+        SearchPasswordsGrid.Rebind()
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Sub __BuildControl__control224(ByVal __ctrl As Control)
-        Dim image As System.Web.UI.WebControls.Image = __BuildControl__control225()
-        Dim literal As DataBoundLiteralControl
-        Dim parser As IParserAccessor = __ctrl
-        ' The image must be added first and the literal second, because __Render__control224
-        ' renders Controls(0) and Controls(1) by position.
-        parser.AddParsedSubObject(image)
-        literal = __BuildControl__control226()
-        parser.AddParsedSubObject(literal)
-        ' The render delegate replaces normal child rendering for this cell, so only what
-        ' __Render__control224 writes reaches the output.
-        __ctrl.SetRenderMethodDelegate(New RenderMethod(AddressOf __Render__control224))
+    Private Sub EraseButton_Click(sender As Object, e As ImageClickEventArgs) Handles EraseButton.Click
+        RadComboBox1.Text = ""
+        SearchPasswordsGrid.Rebind()
     End Sub
 
-    Private Sub __Render__control224(ByVal __w As HtmlTextWriter, ByVal parameterContainer As Control)
-        __w.Write(vbCrLf & "                                                                        ")
-        parameterContainer.Controls(0).RenderControl(__w)
-        __w.Write(vbCrLf & "                                                                        ")
-        ' The account type text is written only when the session flag ShowAccountTypeLabel is
-        ' True. Its literal is still data-bound on every row even when it is not rendered.
-        If Session("ShowAccountTypeLabel") = True Then
-            parameterContainer.Controls(1).RenderControl(__w)
+    Protected Sub RecentPasswordsRadMenu_ItemClick(sender As Object, e As RadMenuEventArgs)
+        PasswordMenuItemClick(sender, e)
+    End Sub
+
+    Protected Sub FavoritePasswordsRadMenu_ItemClick(sender As Object, e As RadMenuEventArgs)
+        PasswordMenuItemClick(sender, e)
+    End Sub
+
+    Protected Sub SearchPasswordsRadMenu_ItemClick(sender As Object, e As RadMenuEventArgs)
+        PasswordMenuItemClick(sender, e)
+    End Sub
+
+    Protected Sub FavoritePasswordListsMenu_ItemClick(sender As Object, e As RadMenuEventArgs)
+        Dim row As GridDataItem = CType(CType(sender, Control).NamingContainer, GridDataItem)
+        If e.Item.Text = "Toggle Favorite Status" Then
+            Dim listID As Object = row.GetDataKeyValue("PasswordListID")
+            If PasswordStore.Change("DELETE FROM FavoritePasswordLists WHERE UserID = @UserID AND PasswordListID = @PasswordListID", "@UserID", UserID, "@PasswordListID", listID) = 0 Then
+                PasswordStore.Change("INSERT INTO FavoritePasswordLists (UserID, PasswordListID) VALUES (@UserID, @PasswordListID)", "@UserID", UserID, "@PasswordListID", listID)
+            End If
         End If
+        RebindGrids()
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control223() As GridTemplateColumn
-        Dim column As New GridTemplateColumn()
-        column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control224), Nothing)
-        column.DataField = "AccountType"
-        column.UniqueName = "AccountType"
-        column.SortExpression = "AccountType"
-        column.HeaderText = "Account Type"
-        column.DataType = GetType(String)
-        column.AutoPostBackOnFilter = True
-        column.CurrentFilterFunction = GridKnownFunction.Contains
-        ' AllowFiltering False gives this column no filter box in the grid's filter row.
-        column.AllowFiltering = False
-        column.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
-        column.ItemStyle.HorizontalAlign = HorizontalAlign.Left
-        column.Visible = False
-        Return column
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control229() As DataBoundLiteralControl
-        ' Interleaves static 0, the encoded URL, static 1, the display value, then static 2,
-        ' producing an anchor whose href calls MM_openBrWindow with the URL and whose display
-        ' style is set per row.
-        Dim literal As New DataBoundLiteralControl(3, 2)
-        literal.TemplateControl = Me
-        literal.SetStaticString(0, vbCrLf & "                                                                        <a href=""javascript: MM_openBrWindow('")
-        literal.SetStaticString(1, "');"" onmouseover=""status=''; return true;"" style=""display: ")
-        literal.SetStaticString(2, ";"">" & vbCrLf & "                                                                            ")
-        AddHandler literal.DataBinding, AddressOf __DataBind__control229
-        Return literal
-    End Function
-
-    Public Sub __DataBind__control229(ByVal sender As Object, ByVal e As EventArgs)
-        Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        Dim container As GridItem = CType(literal.BindingContainer, GridItem)
-        ' Encodes for three layers, innermost first: JavaScriptStringEncode escapes quotes and
-        ' backslashes for the single-quoted script string; doubling % to %25 survives the
-        ' percent-decoding a browser applies to javascript: URLs, so "a%20b" reaches the script as
-        ' "a%20b"; HtmlEncode protects the href attribute.
-        literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"), CultureInfo.InvariantCulture)).Replace("%", "%25")), CultureInfo.CurrentCulture))
-        ' An empty URL hides the anchor with display none, otherwise it shows as a block.
-        literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
+    ' Carries out the row menu items that change data on this page; the others open screens of the
+    ' larger program from the page's client script.
+    Private Sub PasswordMenuItemClick(sender As Object, e As RadMenuEventArgs)
+        Dim row As GridDataItem = CType(CType(sender, Control).NamingContainer, GridDataItem)
+        Dim id As Object = row.GetDataKeyValue("PasswordID")
+        Select Case e.Item.Text
+            Case "Toggle Favorite Status"
+                If PasswordStore.Change("DELETE FROM FavoritePasswords WHERE UserID = @UserID AND PasswordID = @PasswordID", "@UserID", UserID, "@PasswordID", id) = 0 Then
+                    PasswordStore.Change("INSERT INTO FavoritePasswords (UserID, PasswordID) VALUES (@UserID, @PasswordID)", "@UserID", UserID, "@PasswordID", id)
+                End If
+            Case "Delete", "Unlink & Delete Password"
+                PasswordStore.Change("DELETE FROM Passwords WHERE PasswordID = @PasswordID", "@PasswordID", id)
+            Case "Expire Password Now"
+                PasswordStore.Change("UPDATE Passwords SET ExpiryDate = date('now') WHERE PasswordID = @PasswordID", "@PasswordID", id)
+            Case "Check-In Password"
+                PasswordStore.Change("UPDATE Passwords SET CheckOutUserID = NULL, CheckOutUserName = NULL, CheckInAt = NULL WHERE PasswordID = @PasswordID", "@PasswordID", id)
+            Case "Unlink Password"
+                PasswordStore.Change("UPDATE Passwords SET LinkID = NULL WHERE PasswordID = @PasswordID", "@PasswordID", id)
+        End Select
+        RebindGrids()
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control230() As System.Web.UI.WebControls.Image
-        Dim image As New System.Web.UI.WebControls.Image()
-        image.TemplateControl = Me
-        image.ApplyStyleSheetSkin(Me)
-        image.ID = "LaunchURLImage"
-        image.BorderWidth = New Unit(0.0R, UnitType.Pixel)
-        ' This path is root-relative without ~, so it is used as written and not resolved against
-        ' the application path.
-        image.ImageUrl = "/images/black-internet-16.png"
-        CType(image, IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
-        AddHandler image.DataBinding, AddressOf __DataBinding__control230
-        Return image
-    End Function
-
-    Public Sub __DataBinding__control230(ByVal sender As Object, ByVal e As EventArgs)
-        Dim image As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
-        Dim container As GridItem = CType(image.BindingContainer, GridItem)
-        ' The tooltip shows the record's encoded URL.
-        CType(image, IAttributeAccessor).SetAttribute("title", Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()), CultureInfo.CurrentCulture))
+    Private Sub RebindGrids()
+        For Each grid As RadGrid In {RecentPasswordsGrid, FavoritePasswordsGrid, FavoritePasswordListsGrid, SearchPasswordsGrid}
+            grid.Rebind()
+        Next
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control231() As System.Web.UI.WebControls.Image
-        Dim image As New System.Web.UI.WebControls.Image()
-        image.TemplateControl = Me
-        image.ApplyStyleSheetSkin(Me)
-        image.ID = "URLFiller"
-        image.BorderWidth = New Unit(0.0R, UnitType.Pixel)
-        image.ImageUrl = "~/images/spacer.gif"
-        ' The title is set to the empty string, so the spacer shows no tooltip.
-        CType(image, IAttributeAccessor).SetAttribute("title", "")
-        AddHandler image.DataBinding, AddressOf __DataBinding__control231
-        Return image
-    End Function
-
-    Public Sub __DataBinding__control231(ByVal sender As Object, ByVal e As EventArgs)
-        Dim image As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
-        Dim container As GridItem = CType(image.BindingContainer, GridItem)
-        ' The spacer shows only when URL is empty, exactly when the link above is hidden, so each
-        ' row shows either the launch icon or the spacer.
-        image.Visible = CBool(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) = "", "True", "False"))
-    End Sub
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Sub __BuildControl__control228(ByVal __ctrl As Control)
-        ' Children go in order: the anchor-opening literal, the launch icon inside the anchor, a
-        ' literal that closes the anchor, then the spacer outside it.
-        Dim literal As DataBoundLiteralControl = __BuildControl__control229()
-        Dim launchImage, fillerImage As System.Web.UI.WebControls.Image
-        Dim parser As IParserAccessor = __ctrl
-        parser.AddParsedSubObject(literal)
-        launchImage = __BuildControl__control230()
-        parser.AddParsedSubObject(launchImage)
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                        </a>" & vbCrLf & "                                                                        "))
-        fillerImage = __BuildControl__control231()
-        parser.AddParsedSubObject(fillerImage)
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                    "))
+    Protected Sub AddAuditEvent(sender As Object, e As EventArgs)
+        PasswordStore.Change("INSERT INTO AuditEvents (UserID, PasswordID, EventTime) VALUES (@UserID, @PasswordID, datetime('now'))", "@UserID", UserID, "@PasswordID", PasswordID.Text)
     End Sub
 
 End Class
-End Namespace
