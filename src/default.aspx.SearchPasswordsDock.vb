@@ -4,7 +4,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control160() As System.Web.UI.WebControls.Image
-            Dim control As System.Web.UI.WebControls.Image
             Dim image As New System.Web.UI.WebControls.Image()
             image.ApplyStyleSheetSkin(Me)
             image.ID = "MaskImage"
@@ -12,13 +11,11 @@ Namespace ASP
             image.ImageUrl = "/images/black-mask-16.png"
             CType(image, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
             CType(image, System.Web.UI.IAttributeAccessor).SetAttribute("title", "This password is intentially masked and hidden from all users.")
-            control = image
-            Return control
+            Return image
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control158() As System.Web.UI.HtmlControls.HtmlGenericControl
-            Dim control As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim div As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
             div.TemplateControl = Me
             div.ID = "PasswordToBeHidden"
@@ -31,26 +28,22 @@ Namespace ASP
             maskImage = __BuildControl__control160()
             parser.AddParsedSubObject(maskImage)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                                        "))
-            control = div
-            Return control
+            Return div
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control162() As System.Web.UI.WebControls.ImageButton
-            Dim control As System.Web.UI.WebControls.ImageButton
             Dim button As New System.Web.UI.WebControls.ImageButton()
             button.ApplyStyleSheetSkin(Me)
             button.ID = "CheckedOutImage"
             button.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
             button.ImageUrl = "/images/white-info-16.png"
             CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
-            control = button
-            Return control
+            Return button
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control163() As Telerik.Web.UI.RadToolTip
-            Dim control As Telerik.Web.UI.RadToolTip
             Dim toolTip As New Telerik.Web.UI.RadToolTip()
             toolTip.ApplyStyleSheetSkin(Me)
             toolTip.ID = "CheckedOutToolTip"
@@ -60,13 +53,11 @@ Namespace ASP
             toolTip.Position = Telerik.Web.UI.ToolTipPosition.BottomCenter
             toolTip.Skin = "Silk"
             toolTip.Sticky = True
-            control = toolTip
-            Return control
+            Return toolTip
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control161() As System.Web.UI.HtmlControls.HtmlGenericControl
-            Dim control As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim div As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
             div.TemplateControl = Me
             div.ID = "PasswordCheckedOut"
@@ -80,20 +71,17 @@ Namespace ASP
             checkedOutToolTip = __BuildControl__control163()
             parser.AddParsedSubObject(checkedOutToolTip)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                                        "))
-            control = div
-            Return control
+            Return div
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control164() As System.Web.UI.HtmlControls.HtmlGenericControl
-            Dim control As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim div As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
             div.TemplateControl = Me
             div.ID = "PasswordRequiresCheckOut"
             Dim parser As System.Web.UI.IParserAccessor = div
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                                            Requires Checkout" & vbCrLf & "                                                                        "))
-            control = div
-            Return control
+            Return div
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -117,7 +105,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control147() As Telerik.Web.UI.GridTemplateColumn
-            Dim control As Telerik.Web.UI.GridTemplateColumn
             Dim column As New Telerik.Web.UI.GridTemplateColumn()
             column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control148), Nothing)
             column.HeaderText = "Password"
@@ -125,13 +112,11 @@ Namespace ASP
             column.DataField = "Password"
             column.AutoPostBackOnFilter = True
             column.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
-            control = column
-            Return control
+            Return column
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control167() As System.Web.UI.WebControls.Image
-            Dim control As System.Web.UI.WebControls.Image
             Dim image As New System.Web.UI.WebControls.Image()
             image.TemplateControl = Me
             image.ApplyStyleSheetSkin(Me)
@@ -139,8 +124,7 @@ Namespace ASP
             image.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
             CType(image, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
             AddHandler image.DataBinding, AddressOf __DataBinding__control167
-            control = image
-            Return control
+            Return image
         End Function
 
         Public Sub __DataBinding__control167(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -162,20 +146,17 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control165() As Telerik.Web.UI.GridTemplateColumn
-            Dim control As Telerik.Web.UI.GridTemplateColumn
             Dim column As New Telerik.Web.UI.GridTemplateColumn()
             column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control166), Nothing)
             column.HeaderText = "Password Strength"
             column.UniqueName = "PasswordStrength"
             column.AllowFiltering = False
             column.Visible = False
-            control = column
-            Return control
+            Return column
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control168() As Telerik.Web.UI.GridDateTimeColumn
-            Dim control As Telerik.Web.UI.GridDateTimeColumn
             Dim column As New Telerik.Web.UI.GridDateTimeColumn()
             column.DataField = "ExpiryDate"
             column.HeaderText = "Expiry Date"
@@ -187,8 +168,7 @@ Namespace ASP
             column.FilterControlWidth = New System.Web.UI.WebControls.Unit(100R, System.Web.UI.WebControls.UnitType.Pixel)
             column.AllowFiltering = True
             column.Visible = False
-            control = column
-            Return control
+            Return column
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -319,7 +299,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlSearchPasswordsGrid() As Telerik.Web.UI.RadGrid
-            Dim control As Telerik.Web.UI.RadGrid
             Dim grid As New Telerik.Web.UI.RadGrid()
             SearchPasswordsGrid = grid
             grid.ApplyStyleSheetSkin(Me)
@@ -339,13 +318,11 @@ Namespace ASP
             __BuildControl__control169(grid.GroupingSettings)
             __BuildControl__control170(grid.ClientSettings)
             __BuildControl__control173(grid.FilterMenu)
-            control = grid
-            Return control
+            Return grid
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPasswordsPanel() As Telerik.Web.UI.RadAjaxPanel
-            Dim control As Telerik.Web.UI.RadAjaxPanel
             Dim panel As New Telerik.Web.UI.RadAjaxPanel()
             PasswordsPanel = panel
             panel.ApplyStyleSheetSkin(Me)
@@ -356,13 +333,11 @@ Namespace ASP
             grid = __BuildControlSearchPasswordsGrid()
             parser.AddParsedSubObject(grid)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
-            control = panel
-            Return control
+            Return panel
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlSearchResults_Div() As System.Web.UI.HtmlControls.HtmlGenericControl
-            Dim control As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim div As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
             SearchResults_Div = div
             div.TemplateControl = Me
@@ -392,8 +367,7 @@ Namespace ASP
             panel = __BuildControlPasswordsPanel()
             parser.AddParsedSubObject(panel)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
-            control = div
-            Return control
+            Return div
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -408,7 +382,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlSearchPasswordsDock() As Telerik.Web.UI.RadDock
-            Dim control As Telerik.Web.UI.RadDock
             Dim dock As New Telerik.Web.UI.RadDock()
             SearchPasswordsDock = dock
             dock.ApplyStyleSheetSkin(Me)
@@ -427,8 +400,7 @@ Namespace ASP
             dock.AllowedZones = zones
             dock.CssClass = "rdDisabled"
             CType(dock, System.Web.UI.IAttributeAccessor).SetAttribute("style", "border: 0px;")
-            control = dock
-            Return control
+            Return dock
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -439,7 +411,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlZone1() As Telerik.Web.UI.RadDockZone
-            Dim control As Telerik.Web.UI.RadDockZone
             Dim zone As New Telerik.Web.UI.RadDockZone()
             Zone1 = zone
             zone.ApplyStyleSheetSkin(Me)
@@ -449,13 +420,11 @@ Namespace ASP
             zone.BorderStyle = System.Web.UI.WebControls.BorderStyle.None
             CType(zone, System.Web.UI.IAttributeAccessor).SetAttribute("style", "z-index: 20 !important;")
             __BuildControl__control84(zone.Controls)
-            control = zone
-            Return control
+            Return zone
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlImage2() As System.Web.UI.WebControls.Image
-            Dim control As System.Web.UI.WebControls.Image
             Dim image As New System.Web.UI.WebControls.Image()
             Image2 = image
             image.ApplyStyleSheetSkin(Me)
@@ -463,8 +432,7 @@ Namespace ASP
             image.ImageUrl = "~/images/black-history-16.png"
             image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
             CType(image, System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-left: 3px;")
-            control = image
-            Return control
+            Return image
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -475,54 +443,46 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control186() As Telerik.Web.UI.RadMenuItem
-            Dim control As Telerik.Web.UI.RadMenuItem
             Dim item As New Telerik.Web.UI.RadMenuItem()
             item.ApplyStyleSheetSkin(Me)
             item.FocusedCssClass = "BaseColor"
             item.Text = "Check-In Password"
             item.ImageUrl = "~/images/black-checkin-16.png"
             CType(item, System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-            control = item
-            Return control
+            Return item
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control187() As Telerik.Web.UI.RadMenuItem
-            Dim control As Telerik.Web.UI.RadMenuItem
             Dim item As New Telerik.Web.UI.RadMenuItem()
             item.ApplyStyleSheetSkin(Me)
             item.FocusedCssClass = "BaseColor"
             item.Text = "Copy or Email Password Permalink"
             item.ImageUrl = "~/images/black-permalink-16.png"
             CType(item, System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-            control = item
-            Return control
+            Return item
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control188() As Telerik.Web.UI.RadMenuItem
-            Dim control As Telerik.Web.UI.RadMenuItem
             Dim item As New Telerik.Web.UI.RadMenuItem()
             item.ApplyStyleSheetSkin(Me)
             item.FocusedCssClass = "BaseColor"
             item.Text = "Copy or Move to Different Password List"
             item.ImageUrl = "~/images/black-copy-16.png"
             CType(item, System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-            control = item
-            Return control
+            Return item
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control189() As Telerik.Web.UI.RadMenuItem
-            Dim control As Telerik.Web.UI.RadMenuItem
             Dim item As New Telerik.Web.UI.RadMenuItem()
             item.ApplyStyleSheetSkin(Me)
             item.FocusedCssClass = "BaseColor"
             item.Text = "Delete"
             item.ImageUrl = "~/images/black-delete-16.png"
             CType(item, System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-            control = item
-            Return control
+            Return item
         End Function
     End Class
 End Namespace
