@@ -362,11 +362,7 @@ Partial Public Class passwords_shared_default_aspx
     Public Sub __DataBind__control229(ByVal sender As Object, ByVal e As EventArgs)
         Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim container As GridItem = CType(literal.BindingContainer, GridItem)
-        ' Encodes for three layers, innermost first: JavaScriptStringEncode escapes quotes and
-        ' backslashes for the single-quoted script string; doubling % to %25 survives the
-        ' percent-decoding a browser applies to javascript: URLs, so "a%20b" reaches the script as
-        ' "a%20b"; HtmlEncode protects the href attribute.
-        literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"), CultureInfo.InvariantCulture)).Replace("%", "%25")), CultureInfo.CurrentCulture))
+        literal.SetDataBoundString(0, Convert.ToString(EncodeJavaScriptLinkArgument(Eval("URL")), CultureInfo.CurrentCulture))
         ' An empty URL hides the anchor with display none, otherwise it shows as a block.
         literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
     End Sub

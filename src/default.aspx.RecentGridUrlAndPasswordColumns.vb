@@ -40,7 +40,7 @@ Namespace ASP
         Public Sub __DataBind__control234(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             Dim container As GridItem = CType(literal.BindingContainer, GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"), CultureInfo.InvariantCulture)).Replace("%", "%25")), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(EncodeJavaScriptLinkArgument(Eval("URL")), CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("URL"))), CultureInfo.CurrentCulture))
         End Sub
 

@@ -109,6 +109,15 @@ Public Class passwords_shared_default
         Return TreePath.TrimEnd("\"c) & "\" & PasswordList
     End Function
 
+    ' The URL as the argument of a javascript: link's single-quoted script string, inside an href
+    ' attribute. Encodes for three layers, innermost first: JavaScriptStringEncode escapes quotes and
+    ' backslashes for the script string; doubling % to %25 survives the percent-decoding a browser
+    ' applies to javascript: URLs, so "a%20b" reaches the script as "a%20b"; HtmlEncode protects the
+    ' href attribute.
+    Public Function EncodeJavaScriptLinkArgument(URL As Object) As String
+        Return HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(URL, Globalization.CultureInfo.InvariantCulture)).Replace("%", "%25"))
+    End Function
+
     Public Function MaskPassword(Password As String) As String
         Return New String("*"c, 8)
     End Function
